@@ -6,6 +6,7 @@ Public Class Form1
     Dim stopien, wynik
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         stopien = TextBox1.Text
+        If Not IsNumeric(stopien) Then Return
         ' Example: 22 gives 71.6.
         wynik = (stopien * 9) / 5 + 32
         TextBox2.Text = CStr(wynik)
@@ -15,6 +16,7 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         stopien = TextBox1.Text
+        If Not IsNumeric(stopien) Then Return
         ' Example: 22 gives 17.6.
         wynik = stopien * 0.8
         TextBox2.Text = CStr(wynik)
@@ -24,6 +26,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         stopien = TextBox1.Text
+        If Not IsNumeric(stopien) Then Return
         ' The text is converted and added as a number, not joined as text: 22 gives 295.15.
         wynik = stopien + 273.15
         TextBox2.Text = CStr(wynik)
