@@ -36,9 +36,9 @@ Partial Class Form1
         Me.WpiszCyfreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KosztProgramuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CenaOrginaluToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PLNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.USDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.JednaKopiaNaCDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PLNToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.USDToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.SantanderBankToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
@@ -149,29 +149,29 @@ Partial Class Form1
         '
         'CenaOrginaluToolStripMenuItem
         '
-        Me.CenaOrginaluToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PLNToolStripMenuItem})
+        Me.CenaOrginaluToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.USDToolStripMenuItem})
         Me.CenaOrginaluToolStripMenuItem.Name = "CenaOrginaluToolStripMenuItem"
         Me.CenaOrginaluToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.CenaOrginaluToolStripMenuItem.Text = "Price Original"
         '
-        'PLNToolStripMenuItem
+        'USDToolStripMenuItem
         '
-        Me.PLNToolStripMenuItem.Name = "PLNToolStripMenuItem"
-        Me.PLNToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
-        Me.PLNToolStripMenuItem.Text = "0,00 USD"
+        Me.USDToolStripMenuItem.Name = "USDToolStripMenuItem"
+        Me.USDToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.USDToolStripMenuItem.Text = "0,00 USD"
         '
         'JednaKopiaNaCDToolStripMenuItem
         '
-        Me.JednaKopiaNaCDToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PLNToolStripMenuItem1})
+        Me.JednaKopiaNaCDToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.USDToolStripMenuItem1})
         Me.JednaKopiaNaCDToolStripMenuItem.Name = "JednaKopiaNaCDToolStripMenuItem"
         Me.JednaKopiaNaCDToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.JednaKopiaNaCDToolStripMenuItem.Text = "One Copy in CD"
         '
-        'PLNToolStripMenuItem1
+        'USDToolStripMenuItem1
         '
-        Me.PLNToolStripMenuItem1.Name = "PLNToolStripMenuItem1"
-        Me.PLNToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.PLNToolStripMenuItem1.Text = "0,02 USD"
+        Me.USDToolStripMenuItem1.Name = "USDToolStripMenuItem1"
+        Me.USDToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
+        Me.USDToolStripMenuItem1.Text = "0,02 USD"
         '
         'ToolStripSeparator1
         '
@@ -232,9 +232,9 @@ Partial Class Form1
     Friend WithEvents WpiszCyfreToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents KosztProgramuToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CenaOrginaluToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents PLNToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents USDToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents JednaKopiaNaCDToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents PLNToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents USDToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents SantanderBankToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
